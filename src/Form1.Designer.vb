@@ -31,7 +31,7 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NetworkManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NetworkManagerToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ChatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MediaManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PictureManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -121,7 +121,7 @@ Partial Class Form1
         '
         'OpenToolStripMenuItem
         '
-        Me.OpenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NetworkManagerToolStripMenuItem, Me.NetworkManagerToolStripMenuItem1, Me.MediaManagerToolStripMenuItem, Me.FileManagerToolStripMenuItem, Me.PictureManagerToolStripMenuItem})
+        Me.OpenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NetworkManagerToolStripMenuItem, Me.ChatToolStripMenuItem, Me.MediaManagerToolStripMenuItem, Me.FileManagerToolStripMenuItem, Me.PictureManagerToolStripMenuItem})
         Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
         Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
         Me.OpenToolStripMenuItem.Text = "Open"
@@ -132,11 +132,11 @@ Partial Class Form1
         Me.NetworkManagerToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
         Me.NetworkManagerToolStripMenuItem.Text = "Network manager"
         '
-        'NetworkManagerToolStripMenuItem1
+        'ChatToolStripMenuItem
         '
-        Me.NetworkManagerToolStripMenuItem1.Name = "NetworkManagerToolStripMenuItem1"
-        Me.NetworkManagerToolStripMenuItem1.Size = New System.Drawing.Size(169, 22)
-        Me.NetworkManagerToolStripMenuItem1.Text = "Chat"
+        Me.ChatToolStripMenuItem.Name = "ChatToolStripMenuItem"
+        Me.ChatToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
+        Me.ChatToolStripMenuItem.Text = "Chat"
         '
         'MediaManagerToolStripMenuItem
         '
@@ -218,7 +218,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NetworkManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NetworkManagerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MediaManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -12,10 +12,7 @@ Public Class Form1
         MediaControl1.Visible = False
     End Sub
 
-    ''' <summary>
-    ''' This item's caption is "Chat", so it shows the chat panel.
-    ''' </summary>
-    Private Sub NetworkManagerToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetworkManagerToolStripMenuItem1.Click
+    Private Sub ChatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChatToolStripMenuItem.Click
         NetworkManager1.Visible = False
         ChatControl1.Visible = True
         PictureControl1.Visible = False

@@ -23,7 +23,7 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("NetworkManagerToolStripMenuItem", "NetworkManager1")>
-    <InlineData("NetworkManagerToolStripMenuItem1", "ChatControl1")>
+    <InlineData("ChatToolStripMenuItem", "ChatControl1")>
     <InlineData("MediaManagerToolStripMenuItem", "MediaControl1")>
     <InlineData("FileManagerToolStripMenuItem", "FileControl1")>
     <InlineData("PictureManagerToolStripMenuItem", "PictureControl1")>

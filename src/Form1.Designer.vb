@@ -37,9 +37,9 @@ Partial Class Form1
         Me.PictureManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.GuideToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.LinksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GuideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LinksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -158,7 +158,7 @@ Partial Class Form1
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.GuideToolStripMenuItem1, Me.LinksToolStripMenuItem, Me.GuideToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.GuideToolStripMenuItem, Me.LinksToolStripMenuItem, Me.CheckForUpdatesToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
@@ -169,11 +169,11 @@ Partial Class Form1
         Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(170, 22)
         Me.HelpToolStripMenuItem1.Text = "Help"
         '
-        'GuideToolStripMenuItem1
+        'GuideToolStripMenuItem
         '
-        Me.GuideToolStripMenuItem1.Name = "GuideToolStripMenuItem1"
-        Me.GuideToolStripMenuItem1.Size = New System.Drawing.Size(170, 22)
-        Me.GuideToolStripMenuItem1.Text = "Guide"
+        Me.GuideToolStripMenuItem.Name = "GuideToolStripMenuItem"
+        Me.GuideToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.GuideToolStripMenuItem.Text = "Guide"
         '
         'LinksToolStripMenuItem
         '
@@ -181,11 +181,11 @@ Partial Class Form1
         Me.LinksToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.LinksToolStripMenuItem.Text = "Links"
         '
-        'GuideToolStripMenuItem
+        'CheckForUpdatesToolStripMenuItem
         '
-        Me.GuideToolStripMenuItem.Name = "GuideToolStripMenuItem"
-        Me.GuideToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.GuideToolStripMenuItem.Text = "Check for updates"
+        Me.CheckForUpdatesToolStripMenuItem.Name = "CheckForUpdatesToolStripMenuItem"
+        Me.CheckForUpdatesToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.CheckForUpdatesToolStripMenuItem.Text = "Check for updates"
         '
         'AboutToolStripMenuItem
         '
@@ -228,9 +228,9 @@ Partial Class Form1
     Friend WithEvents FileControl1 As C4F.VistaP2P.Win.File.FileControl
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GuideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GuideToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -55,16 +55,13 @@ Public Class Form1
         My.Forms.AboutBox1.Show()
     End Sub
 
-    Private Sub GuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuideToolStripMenuItem.Click
-        ' This item's caption is "Check for updates". The version here is typed into the text
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
+        ' The version here is typed into the text
         ' rather than read from the assembly, so it must be edited with each release.
         MsgBox("This is version 1.2 - please check the website and compare to the current version.")
     End Sub
 
-    ''' <summary>
-    ''' This item's caption is "Guide".
-    ''' </summary>
-    Private Sub GuideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuideToolStripMenuItem1.Click
+    Private Sub GuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuideToolStripMenuItem.Click
         MsgBox("To start chatting with your friends, enter your name, and the name and password of the chat room you are joining or creating. Then prees join and wait until it is connected (look at the bottom). Now press open and choose chat. Now you can send messages to your friends and share files with a click of a button. Enjoy!")
     End Sub
 
